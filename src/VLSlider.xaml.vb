@@ -23,6 +23,7 @@ Public Class VLSlider
         ' SetSlider subtracts this fixed height from the track height so the thumb stays inside
         ' the track.
         VSlider_Scrubber.Height = 15
+        SetSlider(value)
     End Sub
 
     Public Sub SetProperties(ByVal min As Double, ByVal max As Double, ByVal value As Double)
@@ -41,13 +42,13 @@ Public Class VLSlider
         value = Math.Max(min, value)
         value = Math.Min(max, value)
         Me.value = value
-        Dim percent As Double = (value - min) / (max - min)
-        Dim PixTop As Integer = (VSlider_TrackBar.ActualHeight - VSlider_Scrubber.Height) * percent
+        Dim percent As Double = If(max = min, 0.0, (value - min) / (max - min))
+        Dim PixTop As Integer = (VSlider_TrackBar.Height - VSlider_Scrubber.Height) * percent
 
         Canvas.SetTop(VSlider_Scrubber, PixTop)
     End Sub
 
-    Public Sub SetGradient(ByVal BrushStart As Point, ByVal BrushEnd As Point, ByVal GradStart As Integer, ByVal GradStop As Integer)
+    Public Sub SetGradient(ByVal BrushStart As Point, ByVal BrushEnd As Point, ByVal GradStart As Double, ByVal GradStop As Double)
         Grad.StartPoint = BrushStart
         Grad.EndPoint = BrushEnd
         Start.Offset = GradStart
